@@ -76,7 +76,7 @@ Namespace My
         
         Public Sub New()
             MyBase.New
-            System.IO.Directory.SetCurrentDirectory("D:\2015\БИЗНЕС\0059 Управление холдингом\DATABASE.NET")
+            System.IO.Directory.SetCurrentDirectory(System.AppDomain.CurrentDomain.BaseDirectory)
         End Sub
         
         Private Sub Settings_PropertyChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.PropertyChangedEventArgs)

@@ -1,0 +1,10 @@
+#!/usr/bin/env bash
+# Installs what is missing (mono-complete, xvfb), builds, and runs the tests under Xvfb.
+set -euo pipefail
+cd "$(dirname "$0")"
+if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || [ ! -f /usr/lib/mono/4.5/Mono.Data.Sqlite.dll ]; then
+  apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb
+fi
+dotnet build tests/galdelix.Tests.vbproj -nologo -v q
+packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
+xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" tests/bin/Debug/net48/galdelix.Tests.dll -parallel none

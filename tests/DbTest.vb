@@ -1,0 +1,32 @@
+Imports System.Configuration
+Imports System.IO
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Each test runs on a fresh database made from the shipped script in a temporary folder.</summary>
+Public MustInherit Class DbTest
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "galdelix-" & Guid.NewGuid.ToString("N"))
+
+    Protected Sub New()
+        ' Mono's settings provider reads the runner's config, not this one: take the shipped App.config value.
+        Dim section As ClientSettingsSection = ConfigurationManager.GetSection("applicationSettings/galdelix.My.MySettings")
+        galdelix.My.MySettings.Default.ConnectionString = section.Settings.Get("Config_InterfaceConnectionString").Value.ValueXml.InnerText
+        Directory.CreateDirectory(Folder)
+        AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
+        INIT.CreateDatabase()
+        INIT.CurrentMenu = Nothing
+    End Sub
+
+    Protected Shared Function Scalar(sql As String) As Object
+        Return INIT.GetDataTable(sql, 0).Rows(0)(0)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            frm.Close()
+        Next
+        Directory.Delete(Folder, True)
+    End Sub
+End Class
