@@ -23,6 +23,14 @@ Public MustInherit Class DbTest
         Return INIT.GetDataTable(sql, 0).Rows(0)(0)
     End Function
 
+    ''' <summary>Opens a catalog through the main window's own menu item.</summary>
+    Protected Shared Function OpenCatalog(tag As String) As FormCatalog
+        Dim main As New formMain
+        main.Show()
+        main.MenuStrip1.Items(tag).PerformClick()
+        Return Application.OpenForms.OfType(Of FormCatalog).Last()
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
             frm.Close()

@@ -40,7 +40,7 @@ Namespace Controls
             AddHandler butPrevious.Click, Sub() MoveTo(Sub(b) b.MovePrevious())
             AddHandler butNext.Click, Sub() MoveTo(Sub(b) b.MoveNext())
             AddHandler butLast.Click, Sub() MoveTo(Sub(b) b.MoveLast())
-            AddHandler butNew.Click, Sub() _grid?.BindingSource1.AddNew()
+            AddHandler butNew.Click, Sub() If _grid IsNot Nothing Then _grid.BindingSource1.Position = _grid.BindingSource1.IndexOf(_grid.BindingSource1.AddNew())
             AddHandler butDelete.Click, Sub() If _grid?.BindingSource1.Count > 0 Then _grid.BindingSource1.RemoveCurrent()
             AddHandler butSave.Click, Sub() Save()
             AddHandler butRefresh.Click, Sub() Record_Refresh(Nothing)
