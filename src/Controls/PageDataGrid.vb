@@ -31,7 +31,8 @@ Namespace Controls
             _connectionID = connectionID
             _params = params
             DataGridView1.ReadOnly = Not allowEdit
-            DataGridView1.AllowUserToAddRows = allowEdit
+            ' No blank last row: Mono's DataGridView throws when a row is typed into it; New adds rows.
+            DataGridView1.AllowUserToAddRows = False
             DataGridView1.AllowUserToDeleteRows = allowEdit
             DataGridView1.MultiSelect = multiSelect
             Refill()
