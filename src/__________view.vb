@@ -9,7 +9,7 @@ Partial Public Class formДолжности
     Private Sub idДолжность_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles idДолжность.SelectedIndexChanged
         Me.Caption.Text = idДолжность.Text
     End Sub
-    Private Sub Категория_Enter(sender As Object, e As EventArgs)
+    Private Sub Категория_Enter(sender As Object, e As EventArgs) Handles Категория.Enter
 
         ' Static keeps the flag per form instance, so the "company\department" item is added only
         ' on the first entry, not again on later ones.

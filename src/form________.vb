@@ -2,7 +2,7 @@ Public Class formКонтроли
     ''' <summary>
     ''' При вводе данных в строку контроля меняем текст в заголовке
     ''' </summary>
-    Private Sub Цель_TextChanged(sender As Object, e As EventArgs)
+    Private Sub Цель_TextChanged(sender As Object, e As EventArgs) Handles Контроль.TextChanged
         Caption.Text = Контроль.Text()
     End Sub
 
@@ -24,10 +24,10 @@ Public Class formКонтроли
 
     End Sub
 
-    Private Sub Категория_Enter(sender As Object, e As EventArgs)
-        ' Suggestions are built once, while the list is empty; later edits do not refresh them.
-        ' Control text under two characters makes Substring throw.
-        If (Категория.Items.Count = 0) Then
+    Private Sub Категория_Enter(sender As Object, e As EventArgs) Handles Категория.Enter
+        ' Suggestions are built once, while the list is empty and the name has two characters;
+        ' later edits do not refresh them.
+        If Категория.Items.Count = 0 AndAlso Контроль.Text.Length >= 2 Then
             Категория.Items.Add(Номер.Text + "\" + Пункт.Text)
             Категория.Items.Add(Контроль.Text().Substring(0, 1) & "\" & Контроль.Text().Substring(1, 1))
         End If

@@ -12,8 +12,7 @@ Public Class formСотрудники
     Private Sub Категория_Enter(sender As Object, e As System.EventArgs) Handles Категория.Enter
         ' Static keeps its value between calls, so only the first Enter adds an item.
         Static added As Integer = 0
-        If added = 0 Then
-            ' ФИО.Text needs at least two characters here, or Substring throws.
+        If added = 0 AndAlso ФИО.Text.Length >= 2 Then
             Dim item As String = ФИО.Text.Substring(0, 1) & "\" & ФИО.Text.Substring(1, 1)
             Категория.Items.Add(item)
             added = 1

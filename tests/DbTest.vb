@@ -31,6 +31,17 @@ Public MustInherit Class DbTest
         Return Application.OpenForms.OfType(Of FormCatalog).Last()
     End Function
 
+    ''' <summary>Opens the card of the catalog row with this key, as a double-click on the row does.</summary>
+    Protected Shared Function OpenCard(tag As String, key As Long) As FormDefault
+        Dim grid As PageDataGrid = OpenCatalog(tag).PageDataGrid1
+        grid.BindingSource1.Position = Enumerable.Range(0, grid.BindingSource1.Count).First(Function(i) grid.BindingSource1(i)(grid.MenuInfo.KeyField) = key)
+        Return grid.OpenCard()
+    End Function
+
+    Protected Shared Sub RaiseEnter(ctl As Control)
+        GetType(Control).GetMethod("OnEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
             frm.Close()
