@@ -20,11 +20,11 @@ Public Class DoCmd
                 ' The company form passes its own firm id as ParentID. The staff form passes no
                 ' ParentID. Any other form passes the company catalog's MenuID as ParentID.
                 Select Case frm.Name
-                    Case "formКаталог_Компании"
+                    Case "formКомпании"
                         Фирма = frm
                         tagMenu = INIT.get_MenuTagInfo("Каталог_Компании")
                         HT.Add("ParentID", Фирма.idФирма.Text)
-                    Case "formКаталог_Сотрудники"
+                    Case "formСотрудники"
                         Сотрудник = frm
                         tagMenu = INIT.get_MenuTagInfo("Каталог_Сотрудники")
                     Case Else
