@@ -5,7 +5,7 @@ Public Class formReportSupport
     Inherits Form
 
     Public ReadOnly Отчеты_DataSet1 As New Отчеты_DataSet
-    Public ReadOnly DataGridView1 As New DataGridView With {.Name = "DataGridView1", .Dock = DockStyle.Fill, .ReadOnly = True}
+    Public ReadOnly DataGridView1 As New DataGridView With {.Name = "DataGridView1", .Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
 
     Public Sub New()
         Name = "formReportSupport"
