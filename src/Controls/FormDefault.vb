@@ -12,14 +12,12 @@ Namespace Controls
         Public Property My_Tabs As String()
         Public MenuInfo As Core.Menus
         Public Key As Object
-        Public SourceGrid As PageDataGrid
 
         Private _категорияSet As Boolean
 
         ''' <summary>Открывает карточку для строки меню с ключом key (grid - таблица, откуда она открыта).</summary>
         Public Sub OpenRecord(menu As Core.Menus, key As Object, Optional grid As PageDataGrid = Nothing)
             Me.MenuInfo = menu
-            SourceGrid = grid
             Dim nav As PageNavigator = OwnNavigator()
             If nav IsNot Nothing Then
                 nav.Card = Me
