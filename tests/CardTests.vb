@@ -196,9 +196,16 @@ Public Class CardTests
     Public Sub CityListFollowsCountry()
         Dim card As formКомпании = OpenCard("Каталог_Компании", 1)
         Assert.Equal({"Москва", "Санкт-Петербург"}, Items(card.idФирмаГород))
-        card.idФирмаСтрана.Value = 2
+        card.idФирмаСтрана.SelectedIndex = 1
         Assert.Equal({"Минск", "Гомель"}, Items(card.idФирмаГород))
+        Assert.Null(card.idФирмаГород.Value)
         Assert.Equal({"Иванов Иван", "Петрова Анна"}, Items(card.idРуководитель))
+        card.idФирмаСтрана.SelectedIndex = 0
+        Assert.Equal({"Москва", "Санкт-Петербург"}, Items(card.idФирмаГород))
+        card.idФирмаСтрана.SelectedIndex = 1
+        card.idФирмаГород.SelectedIndex = 0
+        Assert.True(card.Save())
+        Assert.Equal("2 3", Scalar("SELECT idФирмаСтрана || ' ' || idФирмаГород FROM [ФИРМЫ список] WHERE idФирма=1"))
     End Sub
 
     <Fact>

@@ -98,6 +98,8 @@ Namespace Controls
         Public Property Value As Object
             Get
                 If _source Is Nothing Then Return Text
+                ' Под Mono выбор из списка меняет Text раньше, чем OnSelectedIndexChanged запомнит код.
+                If TypeOf SelectedItem Is Item Then Return DirectCast(SelectedItem, Item).Id
                 Return _value
             End Get
             Set(v As Object)
