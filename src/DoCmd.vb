@@ -214,6 +214,11 @@ Public Class DoCmd
         End Try
     End Sub
     Public Shared Sub DefaultValuesNeeded_Payment(ByVal sender As Object, ByRef row As DataRow)
+        Try
+            row("Дата") = Now
+        Catch ex As System.Exception
+            MsgBox(ex.Message, vbCritical, "PageDataGrid.DataGridView1_DefaultValuesNeeded(sender,e)")
+        End Try
     End Sub
     Public Shared Sub frmInvoiceUpdate(idDocum As Integer, Optional frmInvoice As Form = Nothing)
         Dim connectionId As Integer = INIT.CurrentMenu.ConnectionID

@@ -85,7 +85,7 @@ Public Class DoCmdTests
         Assert.Equal(Now.Date, CDate(order("Дата")).Date)
 
         Dim payment As DataRowView = NewRow(OpenCatalog("Каталог_Оплата").PageDataGrid1)
-        Assert.True(payment.Row.ItemArray.All(Function(v) IsDBNull(v)))
+        Assert.Equal(Now.Date, CDate(payment("Дата")).Date)
     End Sub
 
     <Fact>
