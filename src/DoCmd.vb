@@ -243,13 +243,15 @@ Public Class DoCmd
             ' them.
             If ButtonName = "Report" Then
                 TopButtonClick = True
-                Dim newfrm As New formReportSupport
-                newfrm.OpenReport(1)
-                newfrm.ShowDialog()
+                Using newfrm As New formReportSupport
+                    newfrm.OpenReport(1)
+                    newfrm.ShowDialog()
+                End Using
             End If
         Catch ex As Exception
-            ' A failure while opening the report is reported back as not handled.
+            ' A failure while opening the report is shown and reported back as not handled.
             TopButtonClick = False
+            MsgBox(ex.Message, vbCritical, "DoCmd.TopButtonClick(frm, ButtonName)")
         End Try
     End Function
     Public Shared Sub Refresh_DataGridView()

@@ -11,7 +11,7 @@ Public Class formКонтроли
     ''' </summary>
     Private Sub butCategory_Click(sender As Object, e As EventArgs)
         'з\д.1
-        Категория.Text = Контроль.Text().Substring(0, 1) & "\" & Контроль.Text().Substring(1, 1)
+        If Контроль.Text.Length >= 2 Then Категория.Text = Контроль.Text().Substring(0, 1) & "\" & Контроль.Text().Substring(1, 1)
     End Sub
 
     ''' <summary>
