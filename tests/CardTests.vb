@@ -115,6 +115,7 @@ Public Class CardTests
     <Fact>
     Public Sub ControlCard()
         Dim card As formКонтроли = OpenCard("Каталог_Контроли", 1)
+        Assert.Equal(card.MinimumSize, card.Size)
         Assert.Equal("Согласование цены", card.Контроль.Text)
         Assert.Equal("Продажи", card.idПроцесс.Text)
         card.Контроль.Text = "Проверка цены"

@@ -15,6 +15,11 @@ Namespace Controls
 
         Private _категорияSet As Boolean
 
+        ''' <summary>Mono сжимает форму с AutoSize до ее содержимого, не глядя на MinimumSize: карточка его держит.</summary>
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            MyBase.SetBoundsCore(x, y, Math.Max(width, MinimumSize.Width), Math.Max(height, MinimumSize.Height), specified)
+        End Sub
+
         ''' <summary>Открывает карточку для строки меню с ключом key (grid - таблица, откуда она открыта).</summary>
         Public Sub OpenRecord(menu As Core.Menus, key As Object, Optional grid As PageDataGrid = Nothing)
             Me.MenuInfo = menu
