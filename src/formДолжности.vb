@@ -1,8 +1,5 @@
 Imports System.Resources
-Imports galdelix.Core.My
 Imports galdelix.Core
-Imports galdelix.Core.Entity
-Imports galdelix.Core.History
 
 Partial Public Class formДолжности
 
