@@ -11,7 +11,7 @@ Public Class formДокументы
         SetКатегория(НРД, НРД, "Substring")
     End Sub
 
-    Private Sub НРД_TextChanged_1(sender As Object, e As EventArgs) Handles НРД.TextChanged
+    Private Sub НРД_TextChanged(sender As Object, e As EventArgs) Handles НРД.TextChanged
         ' The header's placeholder caption is replaced by the title on every edit.
         Caption.Text = НРД.Text
     End Sub

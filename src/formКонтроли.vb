@@ -2,7 +2,7 @@ Public Class formКонтроли
     ''' <summary>
     ''' При вводе данных в строку контроля меняем текст в заголовке
     ''' </summary>
-    Private Sub Цель_TextChanged(sender As Object, e As EventArgs) Handles Контроль.TextChanged
+    Private Sub Контроль_TextChanged(sender As Object, e As EventArgs) Handles Контроль.TextChanged
         Caption.Text = Контроль.Text()
     End Sub
 

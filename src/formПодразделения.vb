@@ -1,6 +1,6 @@
 Public Class formПодразделения
 
-    Private Sub Цель_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Подразделение.TextChanged
+    Private Sub Подразделение_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Подразделение.TextChanged
         Caption.Text = Подразделение.Text
     End Sub
 

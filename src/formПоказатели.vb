@@ -9,7 +9,7 @@ Public Class formПоказатели
             Once = 1
         End If
     End Sub
-    Private Sub Функция_TextChanged(sender As Object, e As EventArgs) Handles Показатель.TextChanged
+    Private Sub Показатель_TextChanged(sender As Object, e As EventArgs) Handles Показатель.TextChanged
         Caption.Text = Показатель.Text
     End Sub
     Private Sub formПоказатели_Load(sender As Object, e As EventArgs) Handles MyBase.Load

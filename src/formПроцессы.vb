@@ -1,5 +1,5 @@
 Public Class formПроцессы
-    Private Sub Цель_TextChanged(sender As Object, e As EventArgs) Handles Процесс.TextChanged
+    Private Sub Процесс_TextChanged(sender As Object, e As EventArgs) Handles Процесс.TextChanged
         Caption.Text = Процесс.Text
     End Sub
 

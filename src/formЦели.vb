@@ -16,7 +16,7 @@ Public Class formЦели
 
     End Sub
 
-    Private Sub Цель_TextChanged_1(sender As Object, e As EventArgs) Handles Цель.TextChanged
+    Private Sub Цель_TextChanged(sender As Object, e As EventArgs) Handles Цель.TextChanged
         Caption.Text = Цель.text
     End Sub
 End Class
