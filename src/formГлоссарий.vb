@@ -6,13 +6,13 @@ Public Class formГлоссарий
 
     Private Sub Категория_Enter(sender As Object, e As EventArgs) Handles Категория.Enter
         ' Static flag per form: the code is added once, and later term edits leave it unchanged.
-        Static Доступность_Категории As Integer = 0
-        If Доступность_Категории = 0 AndAlso Термин.Text.Length >= 2 Then
-            Dim tp As String
+        Static added As Integer = 0
+        If added = 0 AndAlso Термин.Text.Length >= 2 Then
+            Dim item As String
             ' "Term" gives "T\e".
-            tp = Термин.Text.Substring(0, 1) & "\" & Термин.Text.Substring(1, 1)
-            Категория.Items.Add(tp)
-            Доступность_Категории = 1
+            item = Термин.Text.Substring(0, 1) & "\" & Термин.Text.Substring(1, 1)
+            Категория.Items.Add(item)
+            added = 1
         End If
     End Sub
 

@@ -10,12 +10,12 @@ Partial Public Class formДолжности
 
         ' Static keeps the flag per form instance, so the "company\department" item is added only
         ' on the first entry, not again on later ones.
-        Static ff As Integer = 0
-        If ff = 0 Then
+        Static added As Integer = 0
+        If added = 0 Then
             Dim s As String = Me.idФирма.Text & "\" & Me.idПодразделение.Text
 
             Категория.Items.Add(s)
-            ff = 1
+            added = 1
         End If
 
     End Sub

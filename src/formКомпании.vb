@@ -11,12 +11,12 @@ Public Class formКомпании
 
     Private Sub Категория_Enter(sender As Object, e As EventArgs) Handles Категория.Enter
         ' Static per form instance: the country\city item is added only once.
-        Static cnt As Integer
+        Static added As Integer
         Dim newItem As String
-        If cnt = 0 Then
+        If added = 0 Then
             newItem = idФирмаСтрана.Text & "\" & idФирмаГород.Text
             Категория.Items.Add(newItem)
-            cnt = 1
+            added = 1
         End If
 
     End Sub

@@ -11,15 +11,15 @@ Public Class formНСИ
     ''' </summary>
     Private Sub Категория_Enter(sender As System.Object, e As System.EventArgs) Handles Категория.Enter
         ' Static keeps its value between entries, so the code is suggested only once per form.
-        Static check As Integer
+        Static added As Integer
 
         ' Substring needs two characters; the name "Кабель" gives "К\а".
-        If check = 0 AndAlso НСИ.Text.Length >= 2 Then
+        If added = 0 AndAlso НСИ.Text.Length >= 2 Then
             Dim s As String
             'Определяем тип по признакам
             s = НСИ.Text.Substring(0, 1) & "\" & НСИ.Text.Substring(1, 1)
             Категория.Items.Add(s)
-            check = 1
+            added = 1
         End If
     End Sub
 

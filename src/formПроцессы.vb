@@ -9,15 +9,15 @@ Public Class formПроцессы
     Private Sub Категория_Enter(sender As Object, e As EventArgs) Handles Категория.Enter
         ' Kept per form: the code is added once, on the first entry with a name of at least two
         ' characters; later renames do not change it.
-        Static i As Integer = 0
+        Static added As Integer = 0
         Dim value As String
 
-        If i = 0 AndAlso Процесс.Text.Length >= 2 Then
+        If added = 0 AndAlso Процесс.Text.Length >= 2 Then
             ' Example: "Склад" gives "С\к".
             value = Процесс.Text.Substring(0, 1) & "\" & Процесс.Text.Substring(1, 1)
             Категория.Items.Add(value)
 
-            i = 1
+            added = 1
         End If
     End Sub
 

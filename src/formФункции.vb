@@ -1,13 +1,13 @@
 Public Class formФункции
 
   Private Sub Категория_Enter(sender As Object, e As System.EventArgs) Handles Категория.Enter
-    Dim Отрасль As String
+    Dim item As String
     ' Adds the company\department item on first entry only; later edits to either field do not
     ' update it.
     Static iInitDone As Integer = 0
     If iInitDone = 0 Then
-      Отрасль = idФирма.Text & "\" & idПодразделение.Text
-      Категория.Items.Add(Отрасль)
+      item = idФирма.Text & "\" & idПодразделение.Text
+      Категория.Items.Add(item)
       iInitDone = 1
     End If
 
