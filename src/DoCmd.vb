@@ -9,7 +9,6 @@ Public Class DoCmd
         SetTables = False
         Dim btn As String = ""
         Dim Фирма As formКомпании
-        Dim Сотрудник As formСотрудники
         Dim tagMenu As Core.Menus
         Dim div As TabControl = INIT.FindControl(frm.Controls, "groupTabs")
         Dim tp As TabPage = div.SelectedTab
@@ -25,7 +24,6 @@ Public Class DoCmd
                         tagMenu = INIT.get_MenuTagInfo("Каталог_Компании")
                         HT.Add("ParentID", Фирма.idФирма.Text)
                     Case "formСотрудники"
-                        Сотрудник = frm
                         tagMenu = INIT.get_MenuTagInfo("Каталог_Сотрудники")
                     Case Else
                         tagMenu = INIT.get_MenuTagInfo("Каталог_Компании")
